@@ -312,6 +312,7 @@ Partial Class Form1
         '
         Me.BindingNavigator1.AddNewItem = Nothing
         Me.BindingNavigator1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.BindingNavigator1.BindingSource = Me.二字詞BindingSource
         Me.BindingNavigator1.CountItem = Me.BindingNavigatorCountItem
         Me.BindingNavigator1.CountItemFormat = "/ {0}"
         Me.BindingNavigator1.DeleteItem = Nothing
