@@ -311,6 +311,9 @@ Public Class Form1
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        ' Mono's grid fails when the current row lies past the end of the table switched to, so the
+        ' switch starts from the first row, as the new table would.
+        Me.二字詞BindingSource.MoveFirst()
         If ComboBox1.Text = "二字詞" Then
             ' This resets the shared BindingSource to the two-character table after the other
             ' table was shown.
