@@ -33,9 +33,9 @@ Public Class Form1
             ' Both the phrase and the code must be filled in. Otherwise nothing is inserted and no
             ' message is shown.
             If Not Text1.Text = "" And Not Text2.Text = "" Then
-                ' The new ID is one more than the rows now loaded. With 5 rows loaded, the new row
-                ' gets ID 6. Fill then reloads the table so the grid shows it.
-                Me.二字詞TableAdapter.Insert(Me.選擇詞句記錄檔DataSet.二字詞.Count + 1, Text1.Text, Text2.Text)
+                ' The new ID is one more than the largest ID loaded, or 1 in an empty table, so it
+                ' stays free after a delete. Fill then reloads the table so the grid shows it.
+                Me.二字詞TableAdapter.Insert(Val(Me.選擇詞句記錄檔DataSet.二字詞.Compute("Max(ID)", "").ToString) + 1, Text1.Text, Text2.Text)
                 Me.二字詞TableAdapter.Fill(Me.選擇詞句記錄檔DataSet.二字詞)
                 Text1.Text = ""
                 Text2.Text = ""
@@ -44,9 +44,9 @@ Public Class Form1
             End If  '判斷輸入資料是否都有填入
         ElseIf ComboBox1.Text = "三四字詞" Then
             If Not Text1.Text = "" And Not Text2.Text = "" Then
-                ' This uses the same ID rule as the two-character branch, counted on the
+                ' This uses the same ID rule as the two-character branch, on the
                 ' three/four-character table.
-                Me.三_四字詞TableAdapter.Insert(Me.選擇詞句記錄檔DataSet._三_四字詞.Count + 1, Text1.Text, Text2.Text)
+                Me.三_四字詞TableAdapter.Insert(Val(Me.選擇詞句記錄檔DataSet._三_四字詞.Compute("Max(ID)", "").ToString) + 1, Text1.Text, Text2.Text)
                 Me.三_四字詞TableAdapter.Fill(Me.選擇詞句記錄檔DataSet._三_四字詞)
                 Text1.Text = ""
                 Text2.Text = ""
@@ -89,10 +89,10 @@ Public Class Form1
         If ComboBox1.Text = "二字詞" Then
             ' This inserts a placeholder row with "新增" as both phrase and code, for the user to
             ' edit and save with the update button.
-            Me.二字詞TableAdapter.Insert(Me.選擇詞句記錄檔DataSet.二字詞.Count + 1, "新增", "新增")
+            Me.二字詞TableAdapter.Insert(Val(Me.選擇詞句記錄檔DataSet.二字詞.Compute("Max(ID)", "").ToString) + 1, "新增", "新增")
             Me.二字詞TableAdapter.Fill(Me.選擇詞句記錄檔DataSet.二字詞)
         ElseIf ComboBox1.Text = "三四字詞" Then
-            Me.三_四字詞TableAdapter.Insert(Me.選擇詞句記錄檔DataSet._三_四字詞.Count + 1, "新增", "新增")
+            Me.三_四字詞TableAdapter.Insert(Val(Me.選擇詞句記錄檔DataSet._三_四字詞.Compute("Max(ID)", "").ToString) + 1, "新增", "新增")
             Me.三_四字詞TableAdapter.Fill(Me.選擇詞句記錄檔DataSet._三_四字詞)
         Else
         End If

@@ -121,6 +121,12 @@ Public Class Form1Tests
         form.BindingNavigatorDeleteItem.PerformClick()
         Assert.Equal({"1 中文 ㄓㄨㄥ", "3 中間 ㄓㄐ"}, Rows("二字詞"))
         Assert.Equal(2, form.DataGridView1.Rows.Count)
+        ' Both adds after a delete take an ID above the largest one left, not the row count + 1.
+        form.Text1.Text = "中華"
+        form.Text2.Text = "ㄓㄏ"
+        form.Button1.PerformClick()
+        form.BindingNavigatorAddNewItem.PerformClick()
+        Assert.Equal({"1 中文 ㄓㄨㄥ", "3 中間 ㄓㄐ", "4 中華 ㄓㄏ", "5 新增 新增"}, Rows("二字詞"))
     End Sub
 
     <Fact>
