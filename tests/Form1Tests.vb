@@ -1,7 +1,7 @@
 Imports Mono.Data.Sqlite
 
 ''' <summary>
-''' One test a job of ../shared/JOBS.md, each on its own copy of the shipped phrase record file, through
+''' One test a job of the program, each on its own copy of the shipped phrase record file, through
 ''' Form1 as the program opens it.
 ''' </summary>
 Public Class Form1Tests
@@ -54,7 +54,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J1_StartShowsTheTwoCharacterTable()
+    Public Sub StartShowsTheTwoCharacterTable()
         Assert.Equal(3, form.DataGridView1.Rows.Count)
         Assert.Equal("中間", form.DataGridView1.Rows(2).Cells(1).Value)
         Assert.Equal({"1", "中文", "ㄓㄨㄥ"}, {form.TextBox1.Text, form.Text3.Text, form.Text4.Text})
@@ -62,7 +62,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J2_SwitchTablePointsTheGridAtTheChosenTableAndRefillsIt()
+    Public Sub SwitchTablePointsTheGridAtTheChosenTableAndRefillsIt()
         Execute("INSERT INTO 二字詞 VALUES (4, '中華', 'ㄓㄏ')")
         form.二字詞BindingSource.MoveLast()
         form.ComboBox1.SelectedIndex = 1
@@ -74,7 +74,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J3_AddInsertsTheNextIdAndMovesToIt()
+    Public Sub AddInsertsTheNextIdAndMovesToIt()
         form.Text1.Text = "中華"
         form.Text2.Text = "ㄓㄏ"
         form.Button1.PerformClick()
@@ -84,7 +84,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J3_AddWithAnEmptyBoxInsertsNothing()
+    Public Sub AddWithAnEmptyBoxInsertsNothing()
         form.Text1.Text = "中華"
         form.Button1.PerformClick()
         form.Text1.Text = ""
@@ -95,7 +95,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J3_AddOnTheThreeFourCharacterTableWritesThere()
+    Public Sub AddOnTheThreeFourCharacterTableWritesThere()
         form.ComboBox1.SelectedIndex = 1
         form.Text1.Text = "五個字"
         form.Text2.Text = "ㄨㄍㄗ"
@@ -106,7 +106,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J4_UpdateWritesEditsToTheDataFile()
+    Public Sub UpdateWritesEditsToTheDataFile()
         form.二字詞BindingSource.Position = 2
         form.Text3.Focus()
         form.Text3.Text = "中午"
@@ -116,7 +116,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J5_DeleteRemovesTheCurrentRow()
+    Public Sub DeleteRemovesTheCurrentRow()
         form.BindingNavigatorMoveNextItem.PerformClick()
         form.BindingNavigatorDeleteItem.PerformClick()
         Assert.Equal({"1 中文 ㄓㄨㄥ", "3 中間 ㄓㄐ"}, Rows("二字詞"))
@@ -130,14 +130,14 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J6_AddPlaceholderInsertsANewRow()
+    Public Sub AddPlaceholderInsertsANewRow()
         form.BindingNavigatorAddNewItem.PerformClick()
         Assert.Equal("4 新增 新增", Rows("二字詞").Last())
         Assert.Equal(4, form.DataGridView1.Rows.Count)
     End Sub
 
     <Fact>
-    Public Sub J7_FindMovesToTheMatchingPhraseOrElseToTheLastRow()
+    Public Sub FindMovesToTheMatchingPhraseOrElseToTheLastRow()
         form.Text5.Text = "文字"
         form.Button3.PerformClick()
         Assert.Equal("2", form.TextBox1.Text)
@@ -147,7 +147,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J8_ListByPrefixAppendsTheMatchingRows()
+    Public Sub ListByPrefixAppendsTheMatchingRows()
         form.Text5.Text = "中"
         form.Button4.PerformClick()
         form.Button4.PerformClick()
@@ -155,7 +155,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J9_ChangeColoursTogglesDarkAndLight()
+    Public Sub ChangeColoursTogglesDarkAndLight()
         form.Button5.PerformClick()
         Assert.Equal((Color.Black, Color.Yellow), (form.DataGridView1.DefaultCellStyle.BackColor, form.DataGridView1.DefaultCellStyle.ForeColor))
         Assert.Equal(Color.Black, form.BackColor)
@@ -165,7 +165,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J10_BopomofoKeysAppendToTheCodeAndClearIt()
+    Public Sub BopomofoKeysAppendToTheCodeAndClearIt()
         ClickItem(form.ListBox1, "ㄓ")
         ClickItem(form.ListBox2, "ㄥ")
         Assert.Equal("ㄓㄥ", form.Text2.Text)
@@ -174,7 +174,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J10_AtTenCharactersOnlyTheClearKeyWorks()
+    Public Sub AtTenCharactersOnlyTheClearKeyWorks()
         form.Text2.Text = "ㄓㄨㄥㄓㄨㄥㄓㄨㄥㄓ"
         ClickItem(form.ListBox1, "ㄓ")
         ClickItem(form.ListBox2, "ㄥ")
@@ -184,7 +184,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J11_NavigatorMovesTheCurrentRowOnBothTables()
+    Public Sub NavigatorMovesTheCurrentRowOnBothTables()
         Assert.Equal(("1", "/ 3"), (form.BindingNavigatorPositionItem.Text, form.BindingNavigatorCountItem.Text))
         form.BindingNavigatorMoveLastItem.PerformClick()
         Assert.Equal(("3", "中間"), (form.BindingNavigatorPositionItem.Text, form.Text3.Text))
